@@ -13,7 +13,7 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub Button_Click(sender As Object, e As RoutedEventArgs)
-
+        Process.Start("https://servers.fivem.net/servers/detail/example")
     End Sub
 
     Private Sub Button_Click_1(sender As Object, e As RoutedEventArgs)
