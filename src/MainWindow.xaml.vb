@@ -25,8 +25,12 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub Button_Click_3(sender As Object, e As RoutedEventArgs)
-        ' Throws Win32Exception when no program handles the ts3server scheme.
-        Process.Start("ts3server://ts.community.example")
+        ' Process.Start throws Win32Exception when no program handles the ts3server scheme.
+        Try
+            Process.Start("ts3server://ts.community.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show("TeamSpeak 3 is needed to join the voice server.", "Launcher")
+        End Try
     End Sub
 
     Private Sub Button_Click_4(sender As Object, e As RoutedEventArgs)
